@@ -100,7 +100,7 @@ Public Class frmCalculator
                     ' column two back and recurInc holds the one before, and both shift one place
                     ' after every step. At x=0 the division is skipped, so that row of the
                     ' recurrence table holds only the first two columns.
-                    Recurrenceresults = ((2 * n) / xinc) * recurInc - (Recur)
+                    Recurrenceresults = ((2 * (n - 1)) / xinc) * recurInc - (Recur)
                     Recur = recurInc
                     recurInc = Recurrenceresults
                     txtRec.AppendText(Format(Recurrenceresults, "e") + vbTab)

@@ -50,6 +50,12 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
+    Sub RecurrenceTableAgreesWithTheSeries()
+        Calculate("0", "1", "0", "3", "10")
+        Assert.Equal(form.txtResults.Lines(11), form.txtRec.Lines(11))
+    End Sub
+
+    <Fact>
     Sub ClearEmptiesEveryField()
         Calculate("0", "1", "0", "1", "10")
         form.btnClear.PerformClick()
