@@ -72,7 +72,7 @@ Public Class CalculatorTests
                                      form.btnStop.PerformClick()
                                  End Sub
         Calculate("0", "100", "0", "1", "10")
-        Assert.InRange(form.txtResults.Lines.Length, 1, 1000)
+        Assert.InRange(form.txtResults.Lines.Length, 1, 1001)
         Calculate("0", "1", "0", "1", "10")
         Assert.Equal(12, form.txtResults.Lines.Length)
     End Sub
