@@ -2,8 +2,16 @@ Public Class frmCalculator
 
     '---ALL VARIABLES ARE DECLARED---
     Dim exitLoop As Boolean = False
+    Dim exitProgram As Boolean = False
     '---THIS SUB CONTAINS CODE THAT CLOSES AND EXITS THE PROGRAM---
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+        ' While a calculation runs, the DoEvents in its loop would take the quit message that
+        ' Application.Exit posts, so the loop is stopped and clicks Exit again once it has ended.
+        If Not btnCalculate.Enabled Then
+            exitLoop = True
+            exitProgram = True
+            Exit Sub
+        End If
         ' contains a message box with a contact email in case of any other problem.
         MsgBox("Thank You!" + vbNewLine + "For more information email contact@mail.example", MsgBoxStyle.Information, "Exit Application")
         Me.Close() 'closes the form of the main calculator 
@@ -17,13 +25,13 @@ Public Class frmCalculator
         Dim x As Decimal 'x is the initial x value entered by the user
         Dim xinc As Decimal 'xinc is the value of x in the loop, incremented by 0.1
         Dim xfin As Decimal 'xfin will be equal to the final x value entered by the user.
-        Dim result As Decimal 'result will contain the result of the function
+        Dim result As Double 'result will contain the result of the function
         Dim i As Integer 'will be the initial value of n, entered by the user.
         Dim ifin As Integer 'will be the final value of n, entered by the user.
         Dim m As Long 'will be the value of the parameter M
-        Dim Recurrenceresults As Decimal 'will contain the result of the recurrence relation
-        Dim Recur As Decimal 'will be the first values of the recurrence
-        Dim recurInc As Decimal 'will be incremented until reaching n=0
+        Dim Recurrenceresults As Double 'will contain the result of the recurrence relation
+        Dim Recur As Double 'will be the first values of the recurrence
+        Dim recurInc As Double 'will be incremented until reaching n=0
 
         '---CATCHES ANY EXCEPTION---
         Try
@@ -73,6 +81,9 @@ Public Class frmCalculator
         Next
 
         '---CALCULATION OF THE FUNCTION---
+        ' Resets the flag so a Stop clicked before this Calculate does not stop it at once.
+        exitLoop = False
+        btnCalculate.Enabled = False ' no second Calculate can start inside this one
         For xinc = x To xfin Step 0.1 'this will loop from the initial value of x until its final value by increments of 0.1
             ' Lets pending clicks run inside this loop. Without it, a Stop click would not be seen
             ' until the whole table was done.
@@ -110,12 +121,12 @@ Public Class frmCalculator
 
             Next
         Next
-        ' Resets the flag so the next Calculate is not stopped at once.
-        exitLoop = False
+        btnCalculate.Enabled = True
+        If exitProgram Then btnExit.PerformClick()
     End Sub
 
     'We take a look at the summation part of the Bessel Function
-    Function Sum(x As Decimal, n As Short, mValue As Integer) As Decimal
+    Function Sum(x As Decimal, n As Short, mValue As Integer) As Double
 
         Sum = 0 ' The initial value will be set to zero
         Dim m As Long = mValue ' The value entered by the used will be the final value of the loop
@@ -131,7 +142,7 @@ Public Class frmCalculator
     ''' <summary>
     ''' n must be a whole number of zero or more, or the recursion never reaches the zero case.
     ''' </summary>
-    Function Factorial(n As Decimal) As Decimal
+    Function Factorial(n As Decimal) As Double
         ' If n=0 then n!=1
         If n = 0 Then
             Factorial = 1

@@ -47,6 +47,23 @@ Public Class CalculatorTests
         Assert.Contains("n=0", rows(0))
         Assert.Contains("n=1", rows(0))
         Assert.Equal("x=1.0" + vbTab + "7.651977e-001" + vbTab + "4.400506e-001" + vbTab, rows(11))
+        ' α and M at 15 take factorials up to 30!, and x=300 gives a value past 1E+30.
+        Calculate("1", "1", "15", "15", "15")
+        Assert.Equal("x=1" + vbTab + "2.297532e-017" + vbTab, form.txtResults.Lines(1))
+        Calculate("300", "300", "0", "0", "10")
+        Assert.Equal("x=300" + vbTab + "2.514036e+030" + vbTab, form.txtResults.Lines(1))
+        Assert.Empty(captions)
+    End Sub
+
+    <Fact>
+    Sub CalculateClickedWhileRunningIsNotTaken()
+        Dim clicker As New Timer With {.Interval = 1, .Enabled = True}
+        AddHandler clicker.Tick, Sub()
+                                     clicker.Stop()
+                                     Calculate("0", "1", "0", "1", "10")
+                                 End Sub
+        Calculate("0", "20", "0", "1", "10")
+        Assert.Equal(202, form.txtResults.Lines.Length)
     End Sub
 
     <Fact>
@@ -80,14 +97,22 @@ Public Class CalculatorTests
     <Fact>
     Sub ExitSaysGoodbyeAndClosesTheForm()
         ' Runs the form as the program does, so the loop that Application.Exit ends is this one.
+        ' Exit is clicked while a long table is being written, which must stop with the form.
+        Dim exiter As New Timer With {.Interval = 50}
+        AddHandler exiter.Tick, Sub()
+                                    exiter.Stop()
+                                    form.btnExit.PerformClick()
+                                End Sub
         Dim clicker As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler clicker.Tick, Sub()
                                      clicker.Stop()
-                                     form.btnExit.PerformClick()
+                                     exiter.Start()
+                                     Calculate("0", "100", "0", "1", "10")
                                  End Sub
         Application.Run(form)
         Assert.Equal({"Exit Application"}, captions)
         Assert.True(form.IsDisposed)
+        Assert.InRange(form.txtResults.Lines.Length, 1, 1001)
     End Sub
 
     <Fact>
