@@ -39,6 +39,15 @@ Public Class CalculatorTests
         form.btnCalculate.PerformClick()
     End Sub
 
+    ''' <summary>Does a step once, about the given milliseconds later, from whichever message loop runs then.</summary>
+    Private Sub Later(milliseconds As Integer, stepToDo As Action)
+        Dim once As New Timer With {.Interval = milliseconds, .Enabled = True}
+        AddHandler once.Tick, Sub()
+                                  once.Stop()
+                                  stepToDo()
+                              End Sub
+    End Sub
+
     <Fact>
     Sub CalculateFillsTheSeriesTable()
         Calculate("0", "1", "0", "1", "10")
@@ -57,11 +66,7 @@ Public Class CalculatorTests
 
     <Fact>
     Sub CalculateClickedWhileRunningIsNotTaken()
-        Dim clicker As New Timer With {.Interval = 1, .Enabled = True}
-        AddHandler clicker.Tick, Sub()
-                                     clicker.Stop()
-                                     Calculate("0", "1", "0", "1", "10")
-                                 End Sub
+        Later(1, Sub() Calculate("0", "1", "0", "1", "10"))
         Calculate("0", "20", "0", "1", "10")
         Assert.Equal(202, form.txtResults.Lines.Length)
     End Sub
@@ -83,11 +88,7 @@ Public Class CalculatorTests
 
     <Fact>
     Sub StopCutsTheTableShortAndTheNextCalculateRunsInFull()
-        Dim stopper As New Timer With {.Interval = 1, .Enabled = True}
-        AddHandler stopper.Tick, Sub()
-                                     stopper.Stop()
-                                     form.btnStop.PerformClick()
-                                 End Sub
+        Later(1, AddressOf form.btnStop.PerformClick)
         Calculate("0", "100", "0", "1", "10")
         Assert.InRange(form.txtResults.Lines.Length, 1, 1001)
         Calculate("0", "1", "0", "1", "10")
@@ -98,17 +99,10 @@ Public Class CalculatorTests
     Sub ExitSaysGoodbyeAndClosesTheForm()
         ' Runs the form as the program does, so the loop that Application.Exit ends is this one.
         ' Exit is clicked while a long table is being written, which must stop with the form.
-        Dim exiter As New Timer With {.Interval = 50}
-        AddHandler exiter.Tick, Sub()
-                                    exiter.Stop()
-                                    form.btnExit.PerformClick()
-                                End Sub
-        Dim clicker As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler clicker.Tick, Sub()
-                                     clicker.Stop()
-                                     exiter.Start()
-                                     Calculate("0", "100", "0", "1", "10")
-                                 End Sub
+        Later(50, Sub()
+                      Later(50, AddressOf form.btnExit.PerformClick)
+                      Calculate("0", "100", "0", "1", "10")
+                  End Sub)
         Application.Run(form)
         Assert.Equal({"Exit Application"}, captions)
         Assert.True(form.IsDisposed)
