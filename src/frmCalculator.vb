@@ -157,10 +157,7 @@ Public Class frmCalculator
         End If
     End Function
 
-    ''' <summary>
-    ''' This handles btnStop despite its name.
-    ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnStop.Click
+    Private Sub btnStop_Click(sender As Object, e As EventArgs) Handles btnStop.Click
         ' The flag is checked once per x row, so the row in progress finishes first.
         exitLoop = True
     End Sub
