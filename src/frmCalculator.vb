@@ -126,10 +126,9 @@ Public Class frmCalculator
     End Sub
 
     'We take a look at the summation part of the Bessel Function
-    Function Sum(x As Decimal, n As Short, mValue As Integer) As Double
+    Function Sum(x As Decimal, n As Short, m As Integer) As Double
 
         Sum = 0 ' The initial value will be set to zero
-        Dim m As Long = mValue ' The value entered by the used will be the final value of the loop
         ' Runs M+1 terms, so M=0 still gives one term.
         For k As Long = 0 To m ' the loop will run from k=0 
             ' This is term k of the truncated series, (-1)^k x^(2k) / (2^(2k+n) k! (n+k)!). For
