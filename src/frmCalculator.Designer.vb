@@ -39,10 +39,10 @@ Partial Class frmCalculator
         Me.lblTitle = New System.Windows.Forms.Label()
         Me.btnClear = New System.Windows.Forms.Button()
         Me.txtRec = New System.Windows.Forms.TextBox()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.pbRecurrence = New System.Windows.Forms.PictureBox()
+        Me.lblRecurrence = New System.Windows.Forms.Label()
         CType(Me.pbImage, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbRecurrence, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'txtn
@@ -206,26 +206,26 @@ Partial Class frmCalculator
         Me.txtRec.TabStop = False
         Me.txtRec.WordWrap = False
         '
-        'PictureBox1
+        'pbRecurrence
         '
-        Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
-        Me.PictureBox1.Location = New System.Drawing.Point(7, 180)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(248, 54)
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.PictureBox1.TabIndex = 13
-        Me.PictureBox1.TabStop = False
+        Me.pbRecurrence.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pbRecurrence.Image = CType(resources.GetObject("pbRecurrence.Image"), System.Drawing.Image)
+        Me.pbRecurrence.Location = New System.Drawing.Point(7, 180)
+        Me.pbRecurrence.Name = "pbRecurrence"
+        Me.pbRecurrence.Size = New System.Drawing.Size(248, 54)
+        Me.pbRecurrence.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pbRecurrence.TabIndex = 13
+        Me.pbRecurrence.TabStop = False
         '
-        'Label1
+        'lblRecurrence
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(12, 139)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(233, 29)
-        Me.Label1.TabIndex = 14
-        Me.Label1.Text = "Recurrence Relation"
+        Me.lblRecurrence.AutoSize = True
+        Me.lblRecurrence.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRecurrence.Location = New System.Drawing.Point(12, 139)
+        Me.lblRecurrence.Name = "lblRecurrence"
+        Me.lblRecurrence.Size = New System.Drawing.Size(233, 29)
+        Me.lblRecurrence.TabIndex = 14
+        Me.lblRecurrence.Text = "Recurrence Relation"
         '
         'frmCalculator
         '
@@ -233,8 +233,8 @@ Partial Class frmCalculator
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Gray
         Me.ClientSize = New System.Drawing.Size(888, 588)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.lblRecurrence)
+        Me.Controls.Add(Me.pbRecurrence)
         Me.Controls.Add(Me.txtRec)
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.lblTitle)
@@ -254,7 +254,7 @@ Partial Class frmCalculator
         Me.Name = "frmCalculator"
         Me.Text = "Calculator"
         CType(Me.pbImage, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbRecurrence, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -276,6 +276,6 @@ Partial Class frmCalculator
     Friend WithEvents lblTitle As Label
     Friend WithEvents btnClear As Button
     Friend WithEvents txtRec As TextBox
-    Friend WithEvents PictureBox1 As PictureBox
-    Friend WithEvents Label1 As Label
+    Friend WithEvents pbRecurrence As PictureBox
+    Friend WithEvents lblRecurrence As Label
 End Class
